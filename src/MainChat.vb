@@ -35,7 +35,7 @@ Public Class MainChat
                 Dim jsonBody = JsonConvert.SerializeObject(requestBody)
                 Dim content = New StringContent(jsonBody, System.Text.Encoding.UTF8, "application/json")
 
-                Dim response = Await client.PostAsync("https://api.openai.com/v1/chat/completions", content)
+                Dim response = Await client.PostAsync(My.Settings.ChatApiUrl, content)
                 ' The HTTP status is not checked, so only the body decides which message is
                 ' returned.
                 Dim responseString = Await response.Content.ReadAsStringAsync()
@@ -91,8 +91,8 @@ Public Class MainChat
             ' selected.
             RICHchatai.Select(startPos, response.Length)
             RICHchatai.SelectionColor = Color.Orange
-            RICHchatai.SelectionColor = RICHchatai.ForeColor ' Réinitialiser la couleur pour les futurs textes
             RICHchatai.SelectionStart = RICHchatai.TextLength ' Déplacer le curseur à la fin
+            RICHchatai.SelectionColor = RICHchatai.ForeColor ' Réinitialiser la couleur pour les futurs textes
             RICHchatai.ScrollToCaret()
 
             ' Effacer le texte de RICHrequest après l'envoi
@@ -139,8 +139,8 @@ Public Class MainChat
                 RICHchatai.AppendText(response & Environment.NewLine & Environment.NewLine)
                 RICHchatai.Select(startPos, response.Length)
                 RICHchatai.SelectionColor = Color.Orange
-                RICHchatai.SelectionColor = RICHchatai.ForeColor ' Réinitialiser la couleur pour les futurs textes
                 RICHchatai.SelectionStart = RICHchatai.TextLength ' Déplacer le curseur à la fin
+                RICHchatai.SelectionColor = RICHchatai.ForeColor ' Réinitialiser la couleur pour les futurs textes
                 RICHchatai.ScrollToCaret()
 
                 ' Effacer le texte de RICHrequest après l'envoi
