@@ -51,6 +51,11 @@ Public MustInherit Class Banc
         LogOrNot.Check()
     End Sub
 
+    ''' <summary>Raises a control's event as its own On... method does.</summary>
+    Protected Shared Sub Evenement(cible As Control, methode As String, e As EventArgs)
+        GetType(Control).GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cible, {e})
+    End Sub
+
     Protected Shared Sub Pomper(Optional jusqua As Func(Of Boolean) = Nothing)
         Dim fin As DateTime = DateTime.Now.AddSeconds(If(jusqua Is Nothing, 0.3, 15))
         Do

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports EllaVia
 
 Public Class FTPclientTests
@@ -77,9 +76,5 @@ Public Class FTPclientTests
         Dim principal As FTPclient = Demarrer()
         Evenement(principal, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Assert.True(principal.Visible)
-    End Sub
-
-    Private Shared Sub Evenement(cible As Control, methode As String, e As EventArgs)
-        GetType(Control).GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cible, {e})
     End Sub
 End Class

@@ -1,7 +1,6 @@
 Imports System.Diagnostics
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Reflection
 Imports EllaVia
 
 ''' <summary>
@@ -47,7 +46,7 @@ Public Class MainChatTests
         Dim avant As String = chat.RICHchatai.Text
         chat.RICHrequest.Text = prompt
         If parEntree Then
-            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(chat.RICHrequest, {New KeyEventArgs(Keys.Enter)})
+            Evenement(chat.RICHrequest, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Else
             chat.BTNsend.PerformClick()
         End If
