@@ -168,6 +168,7 @@ Public Class FTPclient
             childform.Show()
         Catch ex As Exception
             ' Gérer l'exception
+            MessageBox.Show("Error while opening this window: " & ex.Message)
         End Try
     End Sub
 

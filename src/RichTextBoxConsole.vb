@@ -16,8 +16,11 @@ Public Class RichTextBoxConsole
     Public Overrides Sub Write(ByVal value As Char)
         _stringBuilder.Append(value)
 
-        ' Only a line feed flushes; text without one stays buffered.
+        ' Only a line feed flushes; text without one stays buffered. The line is taken here, on
+        ' the writing thread, so text written after it stays for the next line.
         If value = vbLf Then
+            Dim line As String = _stringBuilder.ToString()
+            _stringBuilder.Clear()
             _output.BeginInvoke(New Action(
                                 Sub()
                                     Dim rtb = TryCast(_output, RichTextBox)
@@ -26,9 +29,7 @@ Public Class RichTextBoxConsole
                                         Exit Sub
                                     End If
 
-                                    rtb.AppendText(_stringBuilder.ToString())
-
-                                    _stringBuilder.Clear()
+                                    rtb.AppendText(line)
 
                                     ' Moving the caret to the end keeps the newest line in view.
                                     rtb.Select(rtb.TextLength, 0)

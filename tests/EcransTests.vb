@@ -22,6 +22,11 @@ Public Class EcransTests
         System.Console.WriteLine("second message")
         Pomper(Function() console.RICHconsole.Text.Contains("second message"))
         Assert.Contains("second message", console.RICHconsole.Text)
+
+        ' Text written after a line feed waits for its own line, even before the first is shown.
+        System.Console.Write("ligne entière" & vbLf & "début")
+        Pomper(Function() console.RICHconsole.Text.Contains("ligne entière"))
+        Assert.EndsWith("ligne entière" & vbLf, console.RICHconsole.Text)
     End Sub
 
     <Fact>
