@@ -48,7 +48,7 @@ Partial Class FTPclient
         Me.LBLUtilitiname = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.BTNclose = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BTNminimize = New System.Windows.Forms.Button()
         Me.LBLloged = New System.Windows.Forms.Label()
         Me.PanelMenuSide.SuspendLayout()
         Me.PanelSubMenuBackup.SuspendLayout()
@@ -442,19 +442,19 @@ Partial Class FTPclient
         Me.BTNclose.Text = "X"
         Me.BTNclose.UseVisualStyleBackColor = True
         '
-        'Button1
+        'BTNminimize
         '
-        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button1.FlatAppearance.BorderSize = 0
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(1011, -2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(25, 22)
-        Me.Button1.TabIndex = 5
-        Me.Button1.Text = "--"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BTNminimize.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BTNminimize.FlatAppearance.BorderSize = 0
+        Me.BTNminimize.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BTNminimize.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
+        Me.BTNminimize.ForeColor = System.Drawing.Color.White
+        Me.BTNminimize.Location = New System.Drawing.Point(1011, -2)
+        Me.BTNminimize.Name = "BTNminimize"
+        Me.BTNminimize.Size = New System.Drawing.Size(25, 22)
+        Me.BTNminimize.TabIndex = 5
+        Me.BTNminimize.Text = "--"
+        Me.BTNminimize.UseVisualStyleBackColor = True
         '
         'LBLloged
         '
@@ -473,7 +473,7 @@ Partial Class FTPclient
         Me.BackColor = System.Drawing.Color.DimGray
         Me.ClientSize = New System.Drawing.Size(1067, 650)
         Me.Controls.Add(Me.LBLloged)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BTNminimize)
         Me.Controls.Add(Me.BTNclose)
         Me.Controls.Add(Me.PanelChildForm)
         Me.Controls.Add(Me.PanelMenuSide)
@@ -517,7 +517,7 @@ Partial Class FTPclient
     Friend WithEvents PanelLogo As Panel
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents LBLname As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents BTNminimize As Button
     Friend WithEvents LBLloged As Label
     Friend WithEvents BTNai As Button
     Friend WithEvents PanelSubMenuAI As Panel

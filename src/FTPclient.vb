@@ -228,7 +228,7 @@ Public Class FTPclient
         End
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BTNminimize_Click(sender As Object, e As EventArgs) Handles BTNminimize.Click
         WindowState = FormWindowState.Minimized
     End Sub
 End Class

@@ -62,7 +62,7 @@ Public Class FTPclientTests
         ' Mono reads a shown window's state back from X, where nothing here minimizes or
         ' maximizes it; a form not yet shown keeps the state that it is given.
         Using fenetre As New FTPclient()
-            Evenement(fenetre.Button1, "OnClick", EventArgs.Empty)
+            Evenement(fenetre.BTNminimize, "OnClick", EventArgs.Empty)
             Assert.Equal(FormWindowState.Minimized, fenetre.WindowState)
             fenetre.WindowState = FormWindowState.Maximized
             Evenement(fenetre, "OnResize", EventArgs.Empty)
